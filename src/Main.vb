@@ -73,6 +73,26 @@ Public Class Main
         ToolStripLabel1.Text = Date.Now.ToString("MMMM dd, yyyy HH:mm:ss")
     End Sub
 
+    Private Sub MainTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Fires once the notify time is reached or passed, then stops the timer.
+        If Date.Now < DT1.Value Then Exit Sub
+
+        ActionButton.Image = My.Resources.b_play
+        CalistirDurdur.Image = My.Resources.b_play
+        ActionButton.Text = "Start"
+        MainTimer.Enabled = False
+        CalistirDurdur.Text = "Start Timer"
+
+        NF1.BalloonTipText = tMessage.Text
+        NF1.ShowBalloonTip(10000)
+
+        If cSesOpsiyon.Text = "Alarm" Then
+            WMP1.URL = System.IO.Path.Combine(App_Path(), "alarm.wav")
+        ElseIf cSesOpsiyon.Text = "Play Selected File" Then
+            WMP1.URL = cSFile.Text
+        End If
+    End Sub
+
     Private Sub Main_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         NF1.Visible = False
     End Sub
@@ -104,17 +124,27 @@ Public Class Main
     End Sub
 
     Private Sub NF1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles NF1.DoubleClick
-        Me.Show()
+        ' Restore first and wait for the window manager's answer: a Show while the window is still
+        ' seen as minimized raises Resize, which hides it again.
         WindowState = FormWindowState.Normal
+        Do While WindowState = FormWindowState.Minimized
+            Application.DoEvents()
+        Loop
+        Me.Show()
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
-        Me.Show()
         WindowState = FormWindowState.Normal
+        Do While WindowState = FormWindowState.Minimized
+            Application.DoEvents()
+        Loop
+        Me.Show()
     End Sub
 
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
         MainTimer.Enabled = False
+        ' Under Mono, End waits on a tray icon that is still shown.
+        NF1.Visible = False
         End
     End Sub
 

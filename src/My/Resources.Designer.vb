@@ -1,0 +1,35 @@
+Option Strict On
+Option Explicit On
+
+
+Namespace My.Resources
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(),  _
+     Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
+    Friend Module Resources
+        
+        Private resourceMan As Global.System.Resources.ResourceManager
+        
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    resourceMan = New Global.System.Resources.ResourceManager("RMBR_en_32.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+        
+        Friend ReadOnly Property b_play() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("b_play"), System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property b_stop() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("b_stop"), System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace
