@@ -134,11 +134,7 @@ Public Class Main
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
-        WindowState = FormWindowState.Normal
-        Do While WindowState = FormWindowState.Minimized
-            Application.DoEvents()
-        Loop
-        Me.Show()
+        NF1_DoubleClick(sender, e)
     End Sub
 
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
