@@ -9,8 +9,8 @@ Public Class Main
 
     Private Sub ActionButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButton.Click
 
-        ' This check runs before the state check, so an empty message also blocks stopping.
-        If tMessage.Text = "" Then
+        ' An empty message blocks starting only; a running timer can always be stopped.
+        If tMessage.Text = "" AndAlso ActionButton.Text = "Start" Then
             MsgBox("Please enter a popup message..", MsgBoxStyle.Exclamation)
             tMessage.Select()
             tMessage.Focus()
@@ -151,7 +151,7 @@ Public Class Main
     ''' </summary>
     Private Sub CalistirDurdur_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalistirDurdur.Click
 
-        If tMessage.Text = "" Then
+        If tMessage.Text = "" AndAlso CalistirDurdur.Text = "Start Timer" Then
             MsgBox("Please enter a popup message.", MsgBoxStyle.Exclamation)
             tMessage.Select()
             tMessage.Focus()

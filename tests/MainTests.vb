@@ -189,6 +189,14 @@ Public Class MainTests
             Assert.NotNull(Modal(AddressOf Control.PerformClick, Sub(Box) Box.Close()))
             AssertRunning(False)
         Next
+        ' A running timer still stops, with no warning, once the message is cleared.
+        For Each Control As ToolStripItem In {Form.ActionButton, Form.CalistirDurdur}
+            Form.tMessage.Text = "Call the dentist"
+            Control.PerformClick()
+            Form.tMessage.Text = ""
+            Assert.Null(Modal(AddressOf Control.PerformClick, Sub(Box) Box.Close()))
+            AssertRunning(False)
+        Next
     End Sub
 
     <Fact>
