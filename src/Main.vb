@@ -77,11 +77,8 @@ Public Class Main
         ' Fires once the notify time is reached or passed, then stops the timer.
         If Date.Now < DT1.Value Then Exit Sub
 
-        ActionButton.Image = My.Resources.b_play
-        CalistirDurdur.Image = My.Resources.b_play
-        ActionButton.Text = "Start"
-        MainTimer.Enabled = False
-        CalistirDurdur.Text = "Start Timer"
+        ' The timer only ticks while running, so the tray item's handler takes its Stop branch.
+        CalistirDurdur_Click(sender, e)
 
         NF1.BalloonTipText = tMessage.Text
         NF1.ShowBalloonTip(10000)
