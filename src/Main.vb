@@ -17,13 +17,9 @@ Public Class Main
             Exit Sub
         End If
 
-        Dim Btn As Boolean
-
         ' The button's Text holds the run state: "Start" means stopped. The tray item
         ' CalistirDurdur keeps the same state in its own Text, so both must be updated together.
-        Btn = ActionButton.Text = "Start"
-
-        If Btn = True Then
+        If ActionButton.Text = "Start" Then
 
             ActionButton.Text = "Stop"
             ActionButton.Image = My.Resources.b_stop
@@ -31,7 +27,6 @@ Public Class Main
             CalistirDurdur.Text = "Stop Timer"
             CalistirDurdur.Image = My.Resources.b_stop
         Else
-            ActionButton.Text = "Stop"
             ActionButton.Image = My.Resources.b_play
             ActionButton.Text = "Start"
             MainTimer.Enabled = False
