@@ -1,4 +1,4 @@
-' RMBR's jobs, driven through its main window as the program creates it (New Main, shown), with
+' What RMBR does, driven through its main window as the program creates it (New Main, shown), with
 ' the settings reset before each test, as on a first start.
 Public Class MainTests
     Implements IDisposable
